@@ -11,6 +11,19 @@ Public Class JobTests
         Return form
     End Function
 
+    'A main window that has drawn 7 from the range 7 to 7.
+    Private Shared Function Form1ThatDrew7() As Form1
+        Dim form As Form1 = NewForm1()
+        SetRange(form, "7", "7")
+        Click(form, "BtnGenerate")
+        Return form
+    End Function
+
+    Private Shared Sub AssertShown(ByVal form As Form, ByVal number As String, ByVal history As String)
+        Assert.Equal(number, Find(Of Label)(form, "lblNumber").Text)
+        Assert.Equal(history, Find(Of TextBox)(form, "TxbPreviousNumbers").Text)
+    End Sub
+
     Private Shared Function Find(Of T As Control)(ByVal form As Form, ByVal name As String) As T
         Return CType(form.Controls.Find(name, True)(0), T)
     End Function
@@ -73,11 +86,8 @@ Public Class JobTests
 
     <Fact>
     Public Sub GenerateStaysWithinTheRangeBothEndsIncludedAndClearEmptiesTheHistory()
-        Dim form As Form1 = NewForm1()
-        SetRange(form, "7", "7")
-        Click(form, "BtnGenerate")
-        Assert.Equal("7", Find(Of Label)(form, "lblNumber").Text)
-        Assert.Equal("7, ", Find(Of TextBox)(form, "TxbPreviousNumbers").Text)
+        Dim form As Form1 = Form1ThatDrew7()
+        AssertShown(form, "7", "7, ")
 
         SetRange(form, "3", "5")
         Dim seen As New HashSet(Of String), history As String = "7, "
@@ -102,17 +112,13 @@ Public Class JobTests
 
     <Fact>
     Public Sub GenerateRefusesAnEmptyBoxAndAMinimumAboveTheMaximum()
-        Dim form As Form1 = NewForm1()
-        SetRange(form, "7", "7")
-        Click(form, "BtnGenerate")
-
+        Dim form As Form1 = Form1ThatDrew7()
         SetRange(form, "7", "")
         Assert.Equal("You must enter numbers in to the boxes!", MessageOf(Sub() Click(form, "BtnGenerate")))
         SetRange(form, "8", "7")
         Assert.Equal("The Minimum value can not be more than the Maximum value", MessageOf(Sub() Click(form, "BtnGenerate")))
 
-        Assert.Equal("7", Find(Of Label)(form, "lblNumber").Text)
-        Assert.Equal("7, ", Find(Of TextBox)(form, "TxbPreviousNumbers").Text)
+        AssertShown(form, "7", "7, ")
         form.Close()
     End Sub
 
