@@ -60,6 +60,8 @@ Public Class Form1
         Dim brushLoc As SolidBrush = New SolidBrush(Color.SteelBlue)
         brushLoc.Color = Color.SteelBlue
         graphLoc.FillRectangle(brushLoc, 0, 0, 450, 55)
+        brushLoc.Dispose()
+        graphLoc.Dispose()
     End Sub
 
     'LinkLabel1 lets the user jump to the web for more downloads.
